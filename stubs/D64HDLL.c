@@ -1,9 +1,10 @@
 /* Stand-in for the D64HDLL.dll board driver (a device, not rebuilt here), built into
  * libD64HDLL.so. Only the calls that the screens make. The cards present are listed by their
  * card IDs in the environment setting D64H_CARDS, separated by commas (such as "0,3"; default
- * one card with ID 0; an empty setting gives no card). d64h_do_writeport keeps a card's 32-bit
+ * one card with ID 0; a setting with no number in it, such as "none", gives no card). d64h_do_writeport keeps a card's 32-bit
  * DO value and d64h_di_readport reads it back, as if a loopback wire joined the two ports. */
 #include <stdlib.h>
+#include <string.h>
 
 #define SUCCESS_NO_ERROR 0
 #define ERROR_INVALID_CARD_ID (-201)
@@ -21,12 +22,13 @@ static void load(void)
     const char *setting = getenv("D64H_CARDS");
     char *end;
     cards = 0;
-    if (!setting)
-        setting = "0";
-    while (*setting && cards < MAX_CARDS) {
-        ids[cards] = (unsigned char)strtol(setting, &end, 0);
-        dout[cards++] = 0;
-        setting = *end ? end + 1 : end;
+    for (setting = setting ? setting : "0"; setting && cards < MAX_CARDS; setting = strchr(end, ',')) {
+        setting += *setting == ',';
+        long id = strtol(setting, &end, 0);
+        if (end != setting) {
+            ids[cards] = (unsigned char)id;
+            dout[cards++] = 0;
+        }
     }
 }
 
