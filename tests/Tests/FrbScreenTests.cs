@@ -8,7 +8,7 @@ using Xunit;
 
 namespace Tests
 {
-    /// <summary>The FRB screen (AD.Form1) against the FRB driver stand-in.</summary>
+    /// <summary>The FRB screen (AD.Form1), as App's Form1 starts it, against the FRB driver stand-in.</summary>
     public class FrbScreenTests : IDisposable
     {
         readonly AD.Form1 form;
@@ -16,7 +16,7 @@ namespace Tests
         public FrbScreenTests()
         {
             Environment.SetEnvironmentVariable("FRB_BOARDS", "2");
-            form = new AD.Form1();
+            form = new Form1();
             form.Show();
         }
 
@@ -59,7 +59,7 @@ namespace Tests
         public void StartWithNoBoardIsRefused()
         {
             Environment.SetEnvironmentVariable("FRB_BOARDS", "0");
-            using (var empty = new AD.Form1())
+            using (var empty = new Form1())
             {
                 Assert.Contains("Find Card Error!!", Screen.Dismissing(empty.Show));
                 Assert.False(Screen.Get<Button>(empty, "btnActive").Enabled);

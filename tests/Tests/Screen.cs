@@ -14,15 +14,23 @@ namespace Tests
     {
         const BindingFlags Any = BindingFlags.Instance | BindingFlags.Public | BindingFlags.NonPublic;
 
-        public static T Get<T>(Form form, string name)
+        static Type Declaring(object target, Func<Type, bool> has)
         {
-            return (T)form.GetType().GetField(name, Any).GetValue(form);
+            var type = target.GetType();
+            while (!has(type))
+                type = type.BaseType;
+            return type;
         }
 
-        public static void Call(object target, string method)
+        public static T Get<T>(Form form, string name)
         {
-            target.GetType().GetMethod(method, Any, null, new[] { typeof(object), typeof(EventArgs) }, null)
-                ?.Invoke(target, new object[] { target, EventArgs.Empty });
+            return (T)Declaring(form, t => t.GetField(name, Any) != null).GetField(name, Any).GetValue(form);
+        }
+
+        public static void Call(Form form, string handler)
+        {
+            Declaring(form, t => t.GetMethod(handler, Any) != null).GetMethod(handler, Any)
+                .Invoke(form, new object[] { form, EventArgs.Empty });
         }
 
         public static void Click(Control lamp)
