@@ -72,20 +72,22 @@ namespace Tests
             Assert.Equal("1:0xc Digital I/O LED Demo", form.Text);
         }
 
+        void AssertRunning(bool running, string caption)
+        {
+            Assert.Equal(caption, form.btnActive.Text);
+            Assert.Equal(running, form.Timer1.Enabled);
+            Assert.True(Enumerable.Range(1, 32).All(n => Lamp("mpbOutputs", n).Enabled == running));
+            Assert.Equal(!running, Screen.Get<Button>(form, "btnExit").Enabled);
+        }
+
         [Fact]
         public void ActiveAndStopSwitchTheOutputsAndPolling()
         {
             Activate(0);
-            Assert.Equal("&STOP", form.btnActive.Text);
-            Assert.True(form.Timer1.Enabled);
-            Assert.True(Lamp("mpbOutputs", 1).Enabled && Lamp("mpbOutputs", 32).Enabled);
-            Assert.False(Screen.Get<Button>(form, "btnExit").Enabled);
+            AssertRunning(true, "&STOP");
 
             Assert.Empty(Screen.Dismissing(() => Press("btnActive")));
-            Assert.Equal("&ACTIVE", form.btnActive.Text);
-            Assert.False(form.Timer1.Enabled);
-            Assert.False(Lamp("mpbOutputs", 1).Enabled || Lamp("mpbOutputs", 32).Enabled);
-            Assert.True(Screen.Get<Button>(form, "btnExit").Enabled);
+            AssertRunning(false, "&ACTIVE");
         }
 
         [Fact]

@@ -66,26 +66,24 @@ namespace Tests
             }
         }
 
+        void AssertRunning(bool running, string caption)
+        {
+            Assert.Equal(caption, Get<Button>("btnActive").Text);
+            Assert.Equal(running, Get<Timer>("timer1").Enabled);
+            Assert.True(new[] { "cbxPort", "cbxSan", "cbxRan" }.All(c => Get<ComboBox>(c).Enabled != running));
+            Assert.Equal(!running, Get<Button>("btnExit").Enabled);
+            Assert.True(new[] { "btnOutput", "btnClear", "btnOpen", "btnTest" }.All(b => Get<Button>(b).Enabled == running));
+            Assert.True(Enumerable.Range(1, 16).All(n => Lamp("mpbo", n).Enabled == running && Lamp("mpbi", n).Enabled == running));
+        }
+
         [Fact]
         public void ActiveAndStopLockTheSettingsAndPoll()
         {
             Press("btnActive");
-            Assert.Equal("&Stop", Get<Button>("btnActive").Text);
-            Assert.True(Get<Timer>("timer1").Enabled);
-            Assert.False(Get<ComboBox>("cbxPort").Enabled);
-            Assert.False(Get<ComboBox>("cbxSan").Enabled);
-            Assert.False(Get<ComboBox>("cbxRan").Enabled);
-            Assert.False(Get<Button>("btnExit").Enabled);
-            Assert.True(new[] { "btnOutput", "btnClear", "btnOpen", "btnTest" }.All(b => Get<Button>(b).Enabled));
-            Assert.True(Lamp("mpbo", 16).Enabled && Lamp("mpbi", 16).Enabled);
+            AssertRunning(true, "&Stop");
 
             Press("btnActive");
-            Assert.Equal("&Active", Get<Button>("btnActive").Text);
-            Assert.False(Get<Timer>("timer1").Enabled);
-            Assert.True(Get<ComboBox>("cbxPort").Enabled);
-            Assert.True(Get<Button>("btnExit").Enabled);
-            Assert.False(Get<Button>("btnOutput").Enabled);
-            Assert.False(Lamp("mpbo", 1).Enabled || Lamp("mpbi", 1).Enabled);
+            AssertRunning(false, "&Active");
         }
 
         [Fact]
