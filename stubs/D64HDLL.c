@@ -1,8 +1,9 @@
 /* Stand-in for the D64HDLL.dll board driver (a device, not rebuilt here), built into
  * libD64HDLL.so. Only the calls that the screens make. The cards present are listed by their
  * card IDs in the environment setting D64H_CARDS, separated by commas (such as "0,3"; default
- * one card with ID 0; a setting with no number in it, such as "none", gives no card). d64h_do_writeport keeps a card's 32-bit
- * DO value and d64h_di_readport reads it back, as if a loopback wire joined the two ports. */
+ * one card with ID 0; a setting with no number in it, such as "none", gives no card).
+ * d64h_do_writeport keeps a card's 32-bit DO value and d64h_di_readport reads it back, as if a
+ * loopback wire joined the two ports. */
 #include <stdlib.h>
 #include <string.h>
 
