@@ -1888,18 +1888,24 @@ namespace DIO
 
             if (btnActive.Text == "&ACTIVE")
             { 
+                //Setting the corresponding controlled card by using card ID 
+                wRet = PCI.D64HU.Functions.d64h_open(bSelCardID);      
+                if (wRet != 0)
+                { 
+					MessageBox.Show("Open Error" + wRet.ToString()); 
+					return; 
+                }
+
 				btnActive.Text = "&STOP"; 
 
 				Timer1.Enabled = true;
 				btnExit.Enabled = false; 
+				cbxSelBoard.Enabled = false; 
 
 				for (i = 1; i <= 32; i++)
                 {
                     ((PictureBox)mpbOutputs[i]).Enabled = true; 
 				} 
-
-                //Setting the corresponding controlled card by using card ID 
-                wRet = PCI.D64HU.Functions.d64h_open(bSelCardID);      
             }
             else
             { 
@@ -1907,6 +1913,7 @@ namespace DIO
 
 				Timer1.Enabled = false; 
 				btnExit.Enabled = true; 
+				cbxSelBoard.Enabled = true; 
 
 				for (i = 1; i <= 32; i++)
 				{ 

@@ -78,6 +78,7 @@ namespace Tests
             Assert.Equal(running, form.Timer1.Enabled);
             Assert.True(Enumerable.Range(1, 32).All(n => Lamp("mpbOutputs", n).Enabled == running));
             Assert.Equal(!running, Screen.Get<Button>(form, "btnExit").Enabled);
+            Assert.Equal(!running, Boards.Enabled);
         }
 
         [Fact]
@@ -87,6 +88,13 @@ namespace Tests
             AssertRunning(true, "&STOP");
 
             Assert.Empty(Screen.Dismissing(() => Press("btnActive")));
+            AssertRunning(false, "&ACTIVE");
+        }
+
+        [Fact]
+        public void ActiveShowsAFailedOpenAndStaysStopped()
+        {
+            Assert.Contains("Open Error" + ErrCode.ERROR_INVALID_CARD_ID, Screen.Dismissing(() => Press("btnActive")));
             AssertRunning(false, "&ACTIVE");
         }
 
