@@ -47,7 +47,7 @@ Module FRB
     Public Function FRB_GetDriverVersion(ByRef wDriverVersion As Short) As Short
     End Function
     <DllImport("FRB.dll", EntryPoint:="FRB_GetConfigAddressSpace")> _
-    Public Function FRB_GetConfigAddressSpace(ByVal wBoardNo As Short, ByVal wAddrBase As Integer, ByVal wIrqNo As Short, ByVal wSubVendor As Short, ByVal wSubDevice As Short, ByVal wSubAux As Short, ByVal wSlotBus As Short, ByVal wSlotDevice As Short) As Short
+    Public Function FRB_GetConfigAddressSpace(ByVal wBoardNo As Short, ByRef wAddrBase As Integer, ByRef wIrqNo As Short, ByRef wSubVendor As Short, ByRef wSubDevice As Short, ByRef wSubAux As Short, ByRef wSlotBus As Short, ByRef wSlotDevice As Short) As Short
     End Function
     '基本型輸出, 輸入函式
     <DllImport("FRB.dll", EntryPoint:="FRB_SendSA")> _
@@ -61,7 +61,7 @@ Module FRB
     Public Function FRB_ReceiveRA(ByVal wPort As Short, ByVal RAn As Short, ByRef wInputData As UShort) As Short
     End Function
     <DllImport("FRB.dll", EntryPoint:="FRB_ReadRAStatus")> _
-    Public Function FRB_ReadRAStatus(ByVal wPort As Short, ByVal bRAStatus As Byte) As Short
+    Public Function FRB_ReadRAStatus(ByVal wPort As Short, ByRef bRAStatus As Byte) As Short
     End Function
     '基本型輸出, 輸入函式(單一介面卡控制)
     <DllImport("FRB.dll", EntryPoint:="FRB_SendSABoard")> _
@@ -75,7 +75,7 @@ Module FRB
     Public Function FRB_ReceiveRABoard(ByVal wBoardNo As Short, ByVal wPort As Short, ByVal RAn As Short, ByRef wInputData As UShort) As Short
     End Function
     <DllImport("FRB.dll", EntryPoint:="FRB_ReadRAStatusBoard")> _
-    Public Function FRB_ReadRAStatusBoard(ByVal wBoardNo As Short, ByVal wPort As Short, ByVal bRAStatus As Byte) As Short
+    Public Function FRB_ReadRAStatusBoard(ByVal wBoardNo As Short, ByVal wPort As Short, ByRef bRAStatus As Byte) As Short
     End Function
 
 

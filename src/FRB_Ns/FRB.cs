@@ -40,8 +40,8 @@ namespace FRB_Ns
         [DllImport("FRB.dll", EntryPoint = "FRB_GetDriverVersion")]
         public static extern ushort GetDriverVersion(out ushort wDriverVersion);
         [DllImport("FRB.dll", EntryPoint = "FRB_GetConfigAddressSpace")]
-        public static extern uint GetConfigAddressSpace(ushort wBoardNo, uint wAddrBase, ushort wIrqNo, 
-            ushort wSubVendor, ushort wSubDevice, ushort wSubAux, ushort wSlotBus, ushort wSlotDevice);
+        public static extern uint GetConfigAddressSpace(ushort wBoardNo, out uint wAddrBase, out ushort wIrqNo, 
+            out ushort wSubVendor, out ushort wSubDevice, out ushort wSubAux, out ushort wSlotBus, out ushort wSlotDevice);
         //--------------------------------
         // DIO制御DLL関数エントリ 
         //--------------------------------
@@ -54,17 +54,17 @@ namespace FRB_Ns
         [DllImport("FRB.dll", EntryPoint = "FRB_ReceiveRA")]
         public static extern ushort ReceiveRA(ushort wPort, ushort RAn, out ushort wInputData);
         /// <summary>
-        /// Unlike the other port calls, wPort is signed here, and the status byte is passed by
-        /// value rather than returned through an out parameter.
+        /// Unlike the other port calls, wPort is signed here; the status byte is returned through
+        /// bRAStatus.
         /// </summary>
         [DllImport("FRB.dll", EntryPoint = "FRB_ReadRAStatus")]
-        public static extern ushort ReadRAStatus(Int16 wPort, byte bRAStatus);
+        public static extern ushort ReadRAStatus(Int16 wPort, out byte bRAStatus);
         [DllImport("FRB.dll", EntryPoint = "FRB_SendSABoard")]
         public static extern ushort SendSABoard(ushort wBoardNo, ushort wPort, ushort SAn, ushort wOutputData);
         [DllImport("FRB.dll", EntryPoint = "FRB_ReceiveRABoard")]
         public static extern ushort ReceiveRABoard(ushort wBoardNo, ushort wPort, ushort RAn, out ushort wInputData);
         [DllImport("FRB.dll", EntryPoint = "FRB_ReadRAStatusBoard")]
-        public static extern ushort ReadRAStatusBoard(ushort wBoardNo, Int16 wPort, byte bRAStatus);
+        public static extern ushort ReadRAStatusBoard(ushort wBoardNo, Int16 wPort, out byte bRAStatus);
 
 
         //--------------------------------
