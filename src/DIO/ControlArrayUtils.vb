@@ -3,7 +3,7 @@ Public Class ControlArrayUtils
 
     Public Shared Function getControlArray(ByVal frm As Control, ByVal controlName As String, Optional ByVal separator As String = "") As Array
         Dim arrControlArray As New ArrayList
-        Dim controlType As Type
+        Dim controlType As Type = GetType(Control)
         Dim c As Control
         Dim index As Int16
         Dim tmpControlName As String
@@ -16,8 +16,7 @@ Public Class ControlArrayUtils
             index = c.Name.ToLower.IndexOf(controlName.ToLower & separator)
             If index = 0 Then 'name starts with controlname+separator
                 tmpControlName = c.Name.Substring(controlName.Length + separator.Length)
-                ' Digits only, so "Label1a" is skipped. A suffix such as "01" still counts as 1,
-                ' but the exact name lookup looks for "Label1" and will not find it.
+                ' Digits only, so "Label1a" is skipped. A suffix such as "01" counts as 1.
                 If IsInteger(tmpControlName) Then
                     If Val(tmpControlName) > m Then m = Val(tmpControlName)
                 End If
@@ -40,10 +39,11 @@ Public Class ControlArrayUtils
 
 
     Private Shared Function getControlFromName(ByRef frm As Control, ByVal controlName As String, ByVal index As Int16, ByVal separator As String) As Control
-        controlName &= separator & index
+        controlName &= separator
         For Each c As Control In frm.Controls
-            ' Case-insensitive, to agree with the lowercased prefix scan.
-            If String.Compare(c.Name, controlName, True) = 0 Then
+            ' Case-insensitive, to agree with the lowercased prefix scan; the suffix is compared by
+            ' value, as in that scan.
+            If c.Name.ToLower.IndexOf(controlName.ToLower) = 0 AndAlso IsInteger(c.Name.Substring(controlName.Length)) AndAlso Val(c.Name.Substring(controlName.Length)) = index Then
                 Return c
             End If
         Next

@@ -62,14 +62,13 @@ namespace controlArray
         
         private static Control getControlFromName(Control frm, System.String controlName, short index, System.String separator)
         {
-            // The index is written without leading zeros, so a control named "btn_03" counts
-            // toward the highest number but is never matched here.
-            controlName = controlName + separator + index;
+            // The number is compared by value, so a control named "btn_03" is matched as 3.
+            controlName = controlName + separator;
             foreach (Control control in frm.Controls)
             {
                 // The comparison ignores case, and the first match in the Controls collection is
                 // the one returned.
-                if (System.String.Compare(control.Name, controlName, true) == 0)
+                if (control.Name.ToLower().IndexOf(controlName.ToLower()) == 0 && IsInteger(control.Name.Substring(controlName.Length)) && Convert.ToInt16(control.Name.Substring(controlName.Length)) == index)
                 {
                     return control;
                 }

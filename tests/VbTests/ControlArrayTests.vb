@@ -18,4 +18,12 @@ Public Class ControlArrayTests
         Assert.Same(panel.Controls("Check3"), found(3))
     End Sub
 
+    <Fact>
+    Public Sub NoMatchingControlGivesAnEmptyArray()
+        Dim panel As New Panel()
+        panel.Controls.Add(New CheckBox With {.Name = "Other1"})
+
+        Assert.Empty(DIO.ControlArrayUtils.getControlArray(panel, "Check"))
+    End Sub
+
 End Class
