@@ -255,7 +255,7 @@ namespace AD
 				cbxRan.Enabled = false;
 				cbxSan.Enabled = false;
 				timer1.Enabled = true;
-				// Exit is disabled while polling, so the driver is only closed after stopping.
+				// Exit is disabled while polling, so Exit closes the driver only after stopping.
 				btnExit.Enabled = false;
 				btnOutput.Enabled = true;
 				btnClear.Enabled = true;
@@ -358,6 +358,8 @@ namespace AD
 				{
 					components.Dispose();
 				}
+				// Closing the window without Exit closes the driver too.
+				FRB.DriverClose();
 			}
 			base.Dispose(disposing);
 		}

@@ -166,6 +166,9 @@ namespace DIO
 			{ 
 				components.Dispose();
 			} 
+			// A card still active when the window closes is closed with it.
+			if (disposing && btnActive.Text == "&STOP")
+				PCI.D64HU.Functions.d64h_close(bSelCardID);
 			base.Dispose(disposing);
 		} 
 
