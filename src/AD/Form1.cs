@@ -156,7 +156,7 @@ namespace AD
 
 			wInitialCode = FRB.DriverInit(out wTotalBoards);
 			// Setup does not stop on a driver error. The board count check below still runs.
-			if (wInitialCode != 0)
+			if (wInitialCode != FRB.NoError)
 			{
 				MessageBox.Show("Driver Initial Error !!!");
 				btnActive.Enabled = false;

@@ -1854,7 +1854,7 @@ namespace DIO
              
 
             wRet= PCI.D64HU.Functions.d64h_scan(ref wCnt, ref baCardStr[0]); 
-            if (wRet!=0) 
+            if (wRet!=PCI.D64HU.ErrCode.SUCCESS_NO_ERROR) 
             { 
                 MessageBox.Show("Driver Inital Error!!Error Code:" + wRet.ToString()); 
                 Close(); 
@@ -1868,7 +1868,7 @@ namespace DIO
 				//Get Card Product ID to stand for the name of Product 
 				wRet= PCI.D64HU.Functions.d64h_cardinfo_get((ushort)j, ref bEntry); 
 
-				if (wRet!=0)
+				if (wRet!=PCI.D64HU.ErrCode.SUCCESS_NO_ERROR)
 				{ 
                     MessageBox.Show( "Get Card Info error!!Error Code:" + wRet.ToString()); 
 					Close(); 
@@ -1893,7 +1893,7 @@ namespace DIO
             { 
                 //Setting the corresponding controlled card by using card ID 
                 wRet = PCI.D64HU.Functions.d64h_open(bSelCardID);      
-                if (wRet != 0)
+                if (wRet != PCI.D64HU.ErrCode.SUCCESS_NO_ERROR)
                 { 
 					MessageBox.Show("Open Error" + wRet.ToString()); 
 					return; 
@@ -1925,7 +1925,7 @@ namespace DIO
 
 				wRet = PCI.D64HU.Functions.d64h_close(bSelCardID); 
 
-                if (wRet != 0)
+                if (wRet != PCI.D64HU.ErrCode.SUCCESS_NO_ERROR)
                 { 
 					MessageBox.Show("Close Error" + wRet.ToString()); 
                 }
@@ -1996,7 +1996,7 @@ namespace DIO
 		wBoardNo=(ushort)(cbxSelBoard.SelectedIndex); 
 		
         wRet = PCI.D64HU.Functions.d64h_cardinfo_get(wBoardNo, ref bSelCardID); 
-		if (wRet!=0)
+		if (wRet!=PCI.D64HU.ErrCode.SUCCESS_NO_ERROR)
 		{ 
             MessageBox.Show("Get Card Information Err:" + wRet.ToString()); 
 		} 
