@@ -187,7 +187,7 @@ namespace AD
 			PictureBox pb = (PictureBox)sender;
 			// The name minus its first five characters is the bit number, e.g. "pbout12" gives 12.
 			// Only lamps named "pbout" plus a number can be clicked.
-			ushort Index = Convert.ToUInt16(Convert.ToString(pb.Name).Remove(0, 5));
+			ushort Index = Convert.ToUInt16(pb.Name.Remove(0, 5));
 			ushort value;
 			ushort i;
 			// A lamp's on or off state is which shared image it holds. The test compares

@@ -1943,7 +1943,7 @@ namespace DIO
 
 			PictureBox tmpPicturebox = (PictureBox)sender; 
              
-			int index= Convert.ToUInt16(Convert.ToString(tmpPicturebox.Name).Remove(0,5));
+			int index= Convert.ToUInt16(tmpPicturebox.Name.Remove(0,5));
 
 			if (((PictureBox)mpbOutputs[index]).BackColor ==System.Drawing.Color.Gray)
                 ((PictureBox)mpbOutputs[index]).BackColor = System.Drawing.Color.Red; 
@@ -1954,10 +1954,8 @@ namespace DIO
             { 
                 if (((PictureBox)mpbOutputs[j]).BackColor == System.Drawing.Color.Red)
 				{ 
-						UInt32 pUInt32;
 						  //Set the value of digital output by using writing operation of port
-						pUInt32=1;
-						ldwPortValue |=(pUInt32) << (j-1);
+						ldwPortValue |= 1u << (j-1);
 				} 
             } 
 
@@ -1974,11 +1972,11 @@ namespace DIO
 		
 			wRet= PCI.D64HU.Functions.d64h_di_readport(bSelCardID, ref ldwPortValue); 
 
-            tbxInput.Text= Convert.ToString((long)ldwPortValue,16); 
+            tbxInput.Text= Convert.ToString(ldwPortValue,16); 
 		
 			for (i = 1; i <= 32; i++)
 			{ 
-				if (((long)ldwPortValue & (1 << (i-1))) ==0)
+				if ((ldwPortValue & (1 << (i-1))) ==0)
 					((PictureBox)mpbInputs[i]).BackColor = System.Drawing.Color.Gray;
 				else 
 					((PictureBox)mpbInputs[i]).BackColor = System.Drawing.Color.Red;
