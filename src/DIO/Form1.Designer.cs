@@ -1929,9 +1929,6 @@ namespace DIO
                 { 
 					MessageBox.Show("Close Error" + wRet.ToString()); 
                 }
-                else
-                {
-                }
 				
 			} 		
 		} 
