@@ -26,12 +26,12 @@ Module FRB
     Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     ' 驅動程式安裝及關閉函數
-    <DllImport("FRB.dll", EntryPoint:="FRB_DriverInit")> _
-    Public Function FRB_DriverInit(ByRef wTotalBoards As Short) As Short
-    End Function
     ''' <summary>
     ''' wTotalBoards is ByRef so the driver can write a value back into the caller's variable.
     ''' </summary>
+    <DllImport("FRB.dll", EntryPoint:="FRB_DriverInit")> _
+    Public Function FRB_DriverInit(ByRef wTotalBoards As Short) As Short
+    End Function
     <DllImport("FRB.dll", EntryPoint:="FRB_DriverClose")> _
     Public Sub FRB_DriverClose()
     End Sub
